@@ -1,0 +1,12 @@
+#!/usr/bin/env bash
+# The README's start command: installs what is missing, builds if needed and starts the program under
+# Mono, on the current X display or, when none is set, on an Xvfb of its own.
+set -e
+cd "$(dirname "$0")"
+bash .ci/install
+dotnet build src/ReleaseCalendarCreator.vbproj
+cd src/bin/Debug/net48
+mkdir -p C:/temp
+display=()
+[ -n "${DISPLAY:-}" ] || display=(xvfb-run -a -s "-screen 0 1280x1024x24")
+MONO_IOMAP=all exec "${display[@]}" mono ReleaseCalendarCreator.exe
