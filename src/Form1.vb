@@ -102,12 +102,12 @@ Public Class Form1
         Dim HTMLFilenameAndPath As String
 
         ' Replace placeholder entries in HTML code base with options selected/typed in by the user.
-        txtHTMLCode.Text = txtHTMLCode.Text.Replace("<title>", "<title>" & txtCalendarTitle.Text)
-        txtHTMLCode.Text = txtHTMLCode.Text.Replace("src=""", "src=""" & txtTeamupURL.Text)
+        Dim HTMLCode As String = txtHTMLCode.Text.Replace("<title>", "<title>" & txtCalendarTitle.Text)
+        HTMLCode = HTMLCode.Replace("src=""", "src=""" & txtTeamupURL.Text)
 
 
         HTMLFilenameAndPath = "C:\temp\" & GlobalVariables.HTMLFilename
-        System.IO.File.WriteAllText(HTMLFilenameAndPath, txtHTMLCode.Text) ' Save the filled out HTML code into a file.
+        System.IO.File.WriteAllText(HTMLFilenameAndPath, HTMLCode) ' Save the filled out HTML code into a file.
 
 
         GlobalVariables.CalendarFolderPathAndFilename = GlobalVariables.CalendarFolderPath & "\" & GlobalVariables.HTMLFilename
@@ -116,7 +116,7 @@ Public Class Form1
 
 
         ' Just to see what the URL of the new file would be online. Once it is actually generated, the user may test it out directly in the default web browser.
-        GlobalVariables.FinalURLBase = GlobalVariables.FinalURLBase & GlobalVariables.HTMLFilename
+        GlobalVariables.FinalURLBase = GlobalVariables.FinalURLBase.Substring(0, GlobalVariables.FinalURLBase.LastIndexOf("/") + 1) & GlobalVariables.HTMLFilename
         btnWhatsNext.Visible = True
         tsStatusLabelProgress.Text = "HTML file created!"
         Me.Cursor = Cursors.Default
