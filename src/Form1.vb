@@ -158,7 +158,15 @@ Public Class Form1
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
+        ' End skips the application framework's save on exit.
+        My.Settings.Save()
         End
+    End Sub
+
+    Private Sub OptionsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OptionsToolStripMenuItem.Click
+        Dim OptionsDialog As New Options
+
+        OptionsDialog.ShowDialog()
     End Sub
 
     Private Sub FeedbackToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FeedbackToolStripMenuItem.Click
@@ -203,6 +211,10 @@ Public Class Form1
 
         ' Centers the form on the screen.
         Me.CenterToScreen()
+
+        If My.Settings.CheckForNewVersionOnStartup = CStr(True) Then
+            ToolStripStatusLabel2_Click(sender, e)
+        End If
     End Sub
 
     Private Sub lnklblClipboard_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)

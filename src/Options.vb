@@ -11,6 +11,7 @@ Public Class Options
 
         Me.Text = GlobalVariables.AppName & " Options"
         ListBox1.SelectedIndex = 0
+        chkVersionOnStartup.Checked = (My.Settings.CheckForNewVersionOnStartup = CStr(True))
         Me.CenterToParent()
 
 
