@@ -6,8 +6,7 @@ cd "$(dirname "$0")"
 bash .ci/install
 dotnet build src/ReleaseCalendarCreator.vbproj
 bash stubs/help-server.sh
+. .ci/display
 cd src/bin/Debug/net48
 mkdir -p C:/temp
-display=()
-[ -n "${DISPLAY:-}" ] || display=(xvfb-run -a -s "-screen 0 1280x1024x24")
-MONO_IOMAP=all exec "${display[@]}" mono ReleaseCalendarCreator.exe
+MONO_IOMAP=all mono ReleaseCalendarCreator.exe

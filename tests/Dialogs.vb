@@ -4,7 +4,9 @@ Imports System.Reflection
 Module Dialogs
 
     ' Runs action; a visible form that match accepts, opened meanwhile, is handed to answer.
+    ' Mono ends a modal loop at once on what a dialog closed just before left in the queue: drain it first.
     Sub WhileOpen(action As Action, match As Func(Of Form, Boolean), answer As Action(Of Form))
+        Application.DoEvents()
         Dim watch As New Timer With {.Interval = 50}
         AddHandler watch.Tick,
             Sub()
