@@ -8,5 +8,4 @@ dotnet build src/ReleaseCalendarCreator.vbproj
 bash stubs/help-server.sh
 . .ci/display
 cd src/bin/Debug/net48
-mkdir -p C:/temp
 MONO_IOMAP=all mono ReleaseCalendarCreator.exe

@@ -107,6 +107,7 @@ Public Class Form1
 
 
         HTMLFilenameAndPath = "C:\temp\" & GlobalVariables.HTMLFilename
+        My.Computer.FileSystem.CreateDirectory("C:\temp")
         System.IO.File.WriteAllText(HTMLFilenameAndPath, HTMLCode) ' Save the filled out HTML code into a file.
 
 

@@ -9,7 +9,8 @@ Public Class CreateTests
     Private ReadOnly baseURL As String = GlobalVariables.FinalURLBase
 
     Public Sub New()
-        IO.Directory.CreateDirectory("C:/temp")
+        ' The program makes C:\temp itself where it is missing.
+        If IO.Directory.Exists("C:/temp") Then IO.Directory.Delete("C:/temp", True)
         IO.Directory.CreateDirectory(folder)
         GlobalVariables.CalendarFolderPath = folder
         main.Show()
