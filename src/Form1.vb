@@ -36,8 +36,8 @@ Public Class Form1
                     Me.Cursor = Cursors.WaitCursor
 
                     lblDownloading.Visible = True
-                    GlobalVariables.dlFilename = "C:\temp\SelvoTix_ReleaseCalendarCreatorSetup.exe"
-                    My.Computer.Network.DownloadFile(GlobalVariables.Path_ReleaseCalendarCreator_exe, GlobalVariables.dlFilename)
+                    GlobalVariables.dlFilename = IO.Path.Combine(IO.Path.GetTempPath(), "SelvoTix_ReleaseCalendarCreatorSetup.exe")
+                    My.Computer.Network.DownloadFile(GlobalVariables.Path_ReleaseCalendarCreator_exe, GlobalVariables.dlFilename, "", "", False, 100000, True)
                     BackgroundWorker2.RunWorkerAsync()
                 End If
             End If
@@ -55,7 +55,7 @@ Public Class Form1
     End Sub
 
     Private Sub BackgroundWorker2_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker2.DoWork
-        lblDownloading.Visible = False
+        Me.Invoke(New MethodInvoker(Sub() lblDownloading.Visible = False))
 
         Dim Proc As Process = Process.Start(GlobalVariables.dlFilename)
         Proc.WaitForExit()
@@ -268,8 +268,8 @@ Public Class Form1
                         Me.Cursor = Cursors.WaitCursor
 
                         lblDownloading.Visible = True
-                        GlobalVariables.dlFilename = "C:\temp\SelvoTix_ReleaseCalendarCreatorSetup.exe"
-                        My.Computer.Network.DownloadFile(GlobalVariables.Path_ReleaseCalendarCreator_exe, GlobalVariables.dlFilename)
+                        GlobalVariables.dlFilename = IO.Path.Combine(IO.Path.GetTempPath(), "SelvoTix_ReleaseCalendarCreatorSetup.exe")
+                        My.Computer.Network.DownloadFile(GlobalVariables.Path_ReleaseCalendarCreator_exe, GlobalVariables.dlFilename, "", "", False, 100000, True)
                         BackgroundWorker2.RunWorkerAsync()
                     End If
 

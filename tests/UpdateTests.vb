@@ -4,7 +4,8 @@ Imports Release_Calendar_Creator
 Public Class UpdateTests
     Implements IDisposable
 
-    Private Const Download As String = "C:/temp/SelvoTix_ReleaseCalendarCreatorSetup.exe"
+    ' The user's own temp folder, not the shared C:\temp.
+    Private ReadOnly Download As String = IO.Path.Combine(IO.Path.GetTempPath(), "SelvoTix_ReleaseCalendarCreatorSetup.exe")
     Private ReadOnly setup As Byte() = Text.Encoding.ASCII.GetBytes("setup served by the test")
     Private ReadOnly listener As New HttpListener
     Private ReadOnly savedTxt As String = GlobalVariables.Path_ReleaseCalendarCreator_txt
@@ -23,7 +24,6 @@ Public Class UpdateTests
         listener.BeginGetContext(AddressOf Serve, Nothing)
         GlobalVariables.Path_ReleaseCalendarCreator_txt = prefix & "version.txt"
         GlobalVariables.Path_ReleaseCalendarCreator_exe = prefix & "setup.exe"
-        IO.Directory.CreateDirectory("C:/temp")
         IO.File.Delete(Download)
         main.Show()
     End Sub
@@ -74,9 +74,15 @@ Public Class UpdateTests
 
     <Fact>
     Public Sub YesDownloadsTheSetupToTemp()
+        ' The thread that hides "Downloading...", which must be the form's own.
+        Dim hiddenOn As Threading.Thread = Nothing
+        AddHandler main.lblDownloading.VisibleChanged, Sub() hiddenOn = Threading.Thread.CurrentThread
+
         CheckForUpdate("9.9.9.9", "Yes")
+        Dialogs.PumpUntil(Function() Not main.BackgroundWorker2.IsBusy)
 
         Assert.Equal(setup, IO.File.ReadAllBytes(Download))
+        Assert.Same(Threading.Thread.CurrentThread, hiddenOn)
     End Sub
 
 End Class
