@@ -13,11 +13,12 @@ Public Class Form1
             Dim updateResponse As HttpWebResponse = updateRequest.GetResponse
             Dim sr As New StreamReader(updateResponse.GetResponseStream)
             Dim tmp As String = sr.ReadToEnd
+            sr.Close()
             Dim thisRelease As String
 
             thisRelease = Application.ProductVersion
 
-            If tmp.Contains(thisRelease) Then
+            If tmp.Trim() = thisRelease Then
                 ToolStripStatusLabel2.Text = "You have the latest version!"
             Else
                 Dim result As Integer
@@ -242,11 +243,15 @@ Public Class Form1
                 Dim updateResponse As HttpWebResponse = updateRequest.GetResponse
                 Dim sr As New StreamReader(updateResponse.GetResponseStream)
                 Dim tmp As String = sr.ReadToEnd
+                sr.Close()
                 Dim thisRelease As String
 
                 thisRelease = Application.ProductVersion
 
-                If tmp.Contains(thisRelease) Then
+                If tmp Is Nothing Then
+                    ToolStripStatusLabel2.Text = "Check for Update"
+                    ToolStripProgressBar1.Value = 0
+                ElseIf tmp.Trim() = thisRelease Then
                     ToolStripStatusLabel2.Text = "You have the latest version!"
                     ToolStripProgressBar1.Visible = False
                 Else
@@ -273,7 +278,7 @@ Public Class Form1
                         BackgroundWorker2.RunWorkerAsync()
                     End If
 
-                    Me.Cursor = Cursors.WaitCursor
+                    Me.Cursor = Cursors.Default
 
 
                 End If
@@ -287,6 +292,7 @@ Public Class Form1
         Me.Cursor = Cursors.WaitCursor
         ToolStripStatusLabel2.Text = "Checking for update..."
         ToolStripProgressBar1.Visible = True
+        ToolStripProgressBar1.Value = 0
         Timer1.Start()
 
         ToolStripStatusLabel2.Text = "Checking for update... " & ToolStripProgressBar1.Value.ToString
