@@ -153,7 +153,7 @@ Public Class Form1
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnWhatsNext.Click
+    Private Sub btnWhatsNext_Click(sender As Object, e As EventArgs) Handles btnWhatsNext.Click
         Dim WhatsNextDialog As New WhatsNext
 
         WhatsNextDialog.ShowDialog()
