@@ -214,7 +214,7 @@ Public Class Form1
         ' Centers the form on the screen.
         Me.CenterToScreen()
 
-        If My.Settings.CheckForNewVersionOnStartup = CStr(True) Then
+        If My.Settings.CheckForNewVersionOnStartup = "True" Then
             ToolStripStatusLabel2_Click(sender, e)
         End If
     End Sub

@@ -11,7 +11,7 @@ Public Class Options
 
         Me.Text = GlobalVariables.AppName & " Options"
         ListBox1.SelectedIndex = 0
-        chkVersionOnStartup.Checked = (My.Settings.CheckForNewVersionOnStartup = CStr(True))
+        chkVersionOnStartup.Checked = (My.Settings.CheckForNewVersionOnStartup = "True")
         Me.CenterToParent()
 
 
@@ -21,9 +21,9 @@ Public Class Options
     Private Sub chkVersionOnStartup_CheckedChanged(sender As Object, e As EventArgs) Handles chkVersionOnStartup.CheckedChanged
         If chkVersionOnStartup.Checked = True Then
             ' The setting stores the text "True" or "False".
-            My.Settings.CheckForNewVersionOnStartup = CStr(True)
+            My.Settings.CheckForNewVersionOnStartup = "True"
         Else
-            My.Settings.CheckForNewVersionOnStartup = CStr(False)
+            My.Settings.CheckForNewVersionOnStartup = "False"
         End If
 
     End Sub
